@@ -34,7 +34,7 @@ Module modWebClient
     Public Function CheckUpdate(ByVal v As String) As Boolean
         Try
             'heck for TV update
-            Dim wrq As WebRequest = WebRequest.Create("http://tvapp.example/client_api_v100/getdata.aspx?d=lastversion&v=" + v)
+            Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=lastversion&v=" + v)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
             Dim wr As WebResponse = wrq.GetResponse
@@ -56,7 +56,7 @@ Module modWebClient
     Public Function CheckMustUpdate(ByVal v As String) As Boolean
         Try
             'heck for TV update
-            Dim wrq As WebRequest = WebRequest.Create("http://tvapp.example/client_api_v100/getdata.aspx?d=forceupdate&v=" + v)
+            Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=forceupdate&v=" + v)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
             Dim wr As WebResponse = wrq.GetResponse
@@ -79,7 +79,7 @@ Module modWebClient
         Dim ds As New DataSet
         Try
 
-            Dim wrq As WebRequest = WebRequest.Create("http://tvapp.example/client_api_v100/getdata.aspx?d=channellist")
+            Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=channellist")
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
             Dim wr As WebResponse = wrq.GetResponse
@@ -96,7 +96,7 @@ Module modWebClient
     Public Function getChannel(ByVal ch As String) As DataSet
         Try
             Dim ds As New DataSet
-            Dim wrq As WebRequest = WebRequest.Create("http://tvapp.example/client_api_v100/getdata.aspx?d=bandwidthlist&ch=" + ch)
+            Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=bandwidthlist&ch=" + ch)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
             Dim wr As WebResponse = wrq.GetResponse
@@ -114,7 +114,7 @@ Module modWebClient
     Public Function getPlayURL(ByVal ch As String, ByVal bw As String) As String
         Try
             Dim ds As New DataSet
-            Dim wrq As WebRequest = WebRequest.Create("http://tvapp.example/client_api_v100/GetData.aspx?d=tvplaylist&ch=" + ch + "&bid=" + bw)
+            Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "GetData.aspx?d=tvplaylist&ch=" + ch + "&bid=" + bw)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
             Dim wr As WebResponse = wrq.GetResponse

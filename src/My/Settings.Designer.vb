@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://tvapp.example/client_api_v100/")>  _
+        Public ReadOnly Property ServerUrl() As String
+            Get
+                Return CType(Me("ServerUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
