@@ -43,6 +43,7 @@ Module modWebClient
             xtr.XmlResolver = Nothing
             Dim ds As New DataSet
             ds.ReadXml(xtr)
+            wr.Close()
             _sourceurl = ds.Tables(0).Rows(0).Item(1).ToString
             If ds.Tables(0).Rows(0).Item(0).ToString = "The Application is up to date." Then
                 Return False
@@ -65,6 +66,7 @@ Module modWebClient
             xtr.XmlResolver = Nothing
             Dim ds As New DataSet
             ds.ReadXml(xtr)
+            wr.Close()
             If ds.Tables(0).Rows(0).Item(0).ToString = "1" Then
                 Return True
             Else
@@ -88,6 +90,7 @@ Module modWebClient
             xtr.XmlResolver = Nothing
 
             ds.ReadXml(xtr)
+            wr.Close()
             Return ds
         Catch ex As Exception
         End Try
@@ -104,6 +107,7 @@ Module modWebClient
             Dim xtr As New XmlTextReader(sr)
             xtr.XmlResolver = Nothing
             ds.ReadXml(xtr)
+            wr.Close()
             Return ds
         Catch ex As Exception
             'do nothing
@@ -122,6 +126,7 @@ Module modWebClient
             Dim xtr As New XmlTextReader(sr)
             xtr.XmlResolver = Nothing
             ds.ReadXml(xtr)
+            wr.Close()
             Return ds.Tables(0).Rows(0).Item(0).ToString
 
         Catch ex As Exception
