@@ -222,12 +222,13 @@ Public Class frmTVLive
     End Sub
 
     ''' <summary>
-    ''' Enter is forwarded only with Alt held. Every other key is forwarded as its key value.
+    ''' Enter is forwarded only with Alt held, as its key code (under Mono KeyValue also carries the
+    ''' Alt bit). Every other key is forwarded as its key value.
     ''' </summary>
     Private Sub tb_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles tb.KeyDown
         If e.KeyCode = Keys.Enter Then
             If e.Alt = True Then
-                myKeyPress(CStr(e.KeyValue))
+                myKeyPress(CStr(e.KeyCode))
             End If
         Else
             

@@ -115,7 +115,7 @@ Namespace AxWMPLib
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.KeyCode = Keys.Escape AndAlso _fullScreen Then fullScreen = False
-            RaiseEvent KeyDownEvent(Me, New _WMPOCXEvents_KeyDownEvent(CShort(e.KeyValue)))
+            RaiseEvent KeyDownEvent(Me, New _WMPOCXEvents_KeyDownEvent(CShort(e.KeyCode)))
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
