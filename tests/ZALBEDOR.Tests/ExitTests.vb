@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Exit ends the process, so these run the program itself against the server stand-in and press
 ''' its keys and buttons with xdotool, once its video window shows (the channels are loaded).
-''' This process's own windows are hidden meanwhile, so that only the program's can be found.
+''' This process's own windows are hidden meanwhile, so that only the program's can be found, and
+''' keys are sent to the program's windows by name, never to whichever window has the focus.
 ''' </summary>
 Public Class ExitTests
 
@@ -13,7 +14,7 @@ Public Class ExitTests
         Using p As Process = Process.Start(psi)
             Dim out As String = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
-            Return out.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).FirstOrDefault()
+            Return out.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).LastOrDefault()
         End Using
     End Function
 
@@ -61,8 +62,7 @@ Public Class ExitTests
 
     <Test>
     Public Sub F4EndsTheProgram()
-        StartProgram()
-        XDo("key F4")
+        XDo("key --window " & StartProgram() & " F4")
         AssertEnds()
     End Sub
 
@@ -78,10 +78,9 @@ Public Class ExitTests
     ''' </summary>
     <Test>
     Public Sub F6InTheFullScreenVideoEndsTheProgram()
-        StartProgram()
-        XDo("key alt+Return")
+        XDo("key --window " & StartProgram() & " alt+Return")
         Ui.Pump(700)
-        XDo("key F6")
+        XDo("key --window " & Find("frmPlayer") & " F6")
         AssertEnds()
     End Sub
 End Class
