@@ -44,7 +44,7 @@ Public Class ExitTests
     Private Function StartProgram() As String
         Dim exe As String = Path.Combine(Application.StartupPath, "ZALBEDOR.exe")
         Dim config As String = exe & ".config"
-        File.WriteAllText(config, File.ReadAllText(config).Replace("http://tvapp.example/client_api_v100/", Ui.Server))
+        File.WriteAllText(config, Text.RegularExpressions.Regex.Replace(File.ReadAllText(config), "<value>[^<]*</value>", "<value>" & Ui.Server & "</value>"))
         Dim psi As New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         program = Process.Start(psi)

@@ -27,7 +27,7 @@ Public Class PlayerTests
     <Test>
     Public Sub VolumeBarClickRoundsUpAndKeysMuteAndUnmuteRestore()
         Dim vol = Ui.TV.UcPlayer1.UcVolume1
-        Raise(vol.cmdbarBlack, "MouseDown", Ui.Mouse(13, 5))
+        Ui.Raise(vol.cmdbarBlack, "MouseDown", Ui.Mouse(13, 5))
         Ui.Click(vol.cmdbarBlack)
         Assert.That(vol.cmdPoint.Left - vol.cmdbarBlack.Left, [Is].EqualTo(16))
         Assert.That(Ui.Player.settings.volume, [Is].EqualTo(10))
@@ -44,10 +44,6 @@ Public Class PlayerTests
         Assert.That(Ui.Player.settings.volume, [Is].EqualTo(5))
     End Sub
 
-    Private Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        Ui.Raise(c, name, e)
-    End Sub
-
     <Test>
     Public Sub FullScreenFromTheButtonAndAltEnterOnly()
         Try
@@ -55,11 +51,11 @@ Public Class PlayerTests
             Assert.That(Ui.Player.fullScreen, "the button")
             Assert.That(PlayerForm.Bounds, [Is].EqualTo(Screen.PrimaryScreen.Bounds))
             Ui.Player.fullScreen = False
-            Raise(Ui.TV.tb, "KeyDown", New KeyEventArgs(Keys.Enter))
+            Ui.Raise(Ui.TV.tb, "KeyDown", New KeyEventArgs(Keys.Enter))
             Assert.That(Ui.Player.fullScreen, [Is].False)
-            Raise(Ui.TV.tb, "KeyDown", New KeyEventArgs(Keys.Enter Or Keys.Alt))
+            Ui.Raise(Ui.TV.tb, "KeyDown", New KeyEventArgs(Keys.Enter Or Keys.Alt))
             Assert.That(Ui.Player.fullScreen, "Alt+Enter")
-            Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Escape))
+            Ui.Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Escape))
             Assert.That(Ui.Player.fullScreen, [Is].False)
         Finally
             Ui.Player.fullScreen = False
@@ -100,16 +96,16 @@ Public Class PlayerTests
         Dim tv = Ui.TV
         Dim start As Point = tv.Location
         Try
-            Raise(tv.UcPlayer1, "MouseDown", Ui.Mouse(100, 20))
+            Ui.Raise(tv.UcPlayer1, "MouseDown", Ui.Mouse(100, 20))
             Cursor.Position = New Point(500, 300)
             Ui.Pump(100)
-            Raise(tv.UcPlayer1, "MouseMove", Ui.Mouse(0, 0))
+            Ui.Raise(tv.UcPlayer1, "MouseMove", Ui.Mouse(0, 0))
             Assert.That(tv.Location, [Is].EqualTo(New Point(400, 280)))
             Assert.That(PlayerForm.Location, [Is].EqualTo(New Point(410, 310)))
-            Raise(tv.UcPlayer1, "MouseDown", Ui.Mouse(100, 60))
+            Ui.Raise(tv.UcPlayer1, "MouseDown", Ui.Mouse(100, 60))
             Cursor.Position = New Point(600, 400)
             Ui.Pump(100)
-            Raise(tv.UcPlayer1, "MouseMove", Ui.Mouse(0, 0))
+            Ui.Raise(tv.UcPlayer1, "MouseMove", Ui.Mouse(0, 0))
             Assert.That(tv.Location, [Is].EqualTo(New Point(400, 280)))
         Finally
             tv.Location = start
@@ -120,7 +116,7 @@ Public Class PlayerTests
     Public Sub KeysGoToTheirJobsInTheTVAndInTheVideoWindow()
         Dim vol As Func(Of Integer) = Function() Ui.Player.settings.volume
         Dim bar = Ui.TV.UcPlayer1.UcVolume1.cmdbarBlack
-        Raise(bar, "MouseDown", Ui.Mouse(80, 5))
+        Ui.Raise(bar, "MouseDown", Ui.Mouse(80, 5))
         Ui.Click(bar)
         Ui.Play(3)
         myKeyPress(Keys.Up)
@@ -130,20 +126,20 @@ Public Class PlayerTests
         myKeyPress(Keys.Left)
         Assert.That(vol(), [Is].EqualTo(45))
         ' In the video window the player's key-down event goes to myKeyPressA.
-        Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Right))
+        Ui.Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Right))
         Assert.That(Ui.Player.URL, Does.Contain("/live/104/"))
-        Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Left))
+        Ui.Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Left))
         Assert.That(Ui.Player.URL, Does.Contain("/live/103/"))
-        Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Up))
+        Ui.Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Up))
         Assert.That(vol(), [Is].EqualTo(50))
-        Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Down))
+        Ui.Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Down))
         Assert.That(vol(), [Is].EqualTo(45))
-        Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.NumPad2))
+        Ui.Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.NumPad2))
         Assert.That(Ui.Player.URL, Does.Contain("/live/102/"))
-        Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Return))
+        Ui.Raise(Ui.Player, "KeyDown", New KeyEventArgs(Keys.Return))
         Assert.That(Ui.Player.fullScreen)
         Ui.Player.fullScreen = False
-        Raise(Ui.TV.tb, "KeyDown", New KeyEventArgs(Keys.D4))
+        Ui.Raise(Ui.TV.tb, "KeyDown", New KeyEventArgs(Keys.D4))
         Assert.That(Ui.Player.URL, Does.Contain("/live/104/"))
     End Sub
 
