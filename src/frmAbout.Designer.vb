@@ -30,12 +30,12 @@ Partial Class frmAbout
         '
         Me.lblText.Location = New System.Drawing.Point(12, 9)
         Me.lblText.Name = "lblText"
-        Me.lblText.Size = New System.Drawing.Size(360, 300)
+        Me.lblText.Size = New System.Drawing.Size(360, 185)
         Me.lblText.TabIndex = 0
         '
         'cmdOK
         '
-        Me.cmdOK.Location = New System.Drawing.Point(297, 316)
+        Me.cmdOK.Location = New System.Drawing.Point(297, 200)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(75, 23)
         Me.cmdOK.TabIndex = 1
@@ -47,7 +47,7 @@ Partial Class frmAbout
         Me.AcceptButton = Me.cmdOK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(384, 351)
+        Me.ClientSize = New System.Drawing.Size(384, 235)
         Me.Controls.Add(Me.cmdOK)
         Me.Controls.Add(Me.lblText)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
