@@ -58,11 +58,8 @@ Module Program
         Dim rows As New List(Of String())
         Select Case q("d")
             Case "lastversion"
-                If Older(q("v"), versions.@newest) Then
-                    rows.Add({"Version " & versions.@newest & " is available.", host & versions.@setup})
-                Else
-                    rows.Add({"The Application is up to date.", host & versions.@setup})
-                End If
+                Dim message As String = If(Older(q("v"), versions.@newest), "Version " & versions.@newest & " is available.", "The Application is up to date.")
+                rows.Add({message, host & versions.@setup})
             Case "forceupdate"
                 rows.Add({If(Older(q("v"), versions.@oldest), "1", "0")})
             Case "channellist"
