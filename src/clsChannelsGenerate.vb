@@ -102,9 +102,9 @@ Public Class clsChannelsGenerate
             _c = 0
 
 
-            ' With no saved preference, the last bandwidth row is used. A channel with no rows
-            ' throws here and the outer Catch skips playback.
-            If s_bName = "" Then
+            ' With no saved preference, or one this channel lacks, the last bandwidth row is used.
+            ' A channel with no rows throws here and the outer Catch skips playback.
+            If s_Channel = "" Then
                 s_bName = ds.Tables(0).Rows(ds.Tables(0).Rows.Count - 1)(1)
             End If
 

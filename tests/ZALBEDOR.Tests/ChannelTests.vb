@@ -45,10 +45,13 @@ Public Class ChannelTests
     End Sub
 
     <Test>
-    Public Sub WithNoSavedBandwidthPlaysTheLastRow()
-        Ui.Play(3)
-        Assert.That(Ui.Player.URL, Does.EndWith("/live/103/256k"))
-        Assert.That(Global.ZALBEDOR.My.Forms.frmPlayer.Label1.Text, [Is].EqualTo("3 : Music(256k)"))
+    Public Sub WithNoSavedBandwidthOrOneTheChannelLacksPlaysAndNamesTheLastRow()
+        For Each saved In {"", "512k"}
+            If saved <> "" Then File.WriteAllText("bandwidth.dat", saved & vbCrLf)
+            Ui.Play(3)
+            Assert.That(Ui.Player.URL, Does.EndWith("/live/103/256k"), saved)
+            Assert.That(Global.ZALBEDOR.My.Forms.frmPlayer.Label1.Text, [Is].EqualTo("3 : Music(256k)"), saved)
+        Next
     End Sub
 
     <Test>
