@@ -19,7 +19,7 @@ Public Class ExitTests
     End Function
 
     Private Shared Function Find(ByVal name As String) As String
-        Return XDo("search --onlyvisible --name ^" & name & "$")
+        Return XDo("search --onlyvisible --name ""^" & name & "$""")
     End Function
 
     <SetUp>
@@ -40,14 +40,32 @@ Public Class ExitTests
         Global.ZALBEDOR.My.Forms.frmPlayer.Show()
     End Sub
 
-    ''' <summary>Starts the program and returns its TV window once its video window is showing.</summary>
-    Private Function StartProgram() As String
+    ''' <summary>Starts the program against the server stand-in; what it prints goes to output.</summary>
+    Private Sub Launch(Optional ByVal output As Text.StringBuilder = Nothing)
         Dim exe As String = Path.Combine(Application.StartupPath, "ZALBEDOR.exe")
         Dim config As String = exe & ".config"
         File.WriteAllText(config, Text.RegularExpressions.Regex.Replace(File.ReadAllText(config), "<value>[^<]*</value>", "<value>" & Ui.Server & "</value>"))
         Dim psi As New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        psi.RedirectStandardOutput = output IsNot Nothing
+        psi.RedirectStandardError = output IsNot Nothing
         program = Process.Start(psi)
+        If output IsNot Nothing Then
+            Dim keep As DataReceivedEventHandler = Sub(o, e)
+                                                       SyncLock output
+                                                           output.AppendLine(e.Data)
+                                                       End SyncLock
+                                                   End Sub
+            AddHandler program.OutputDataReceived, keep
+            AddHandler program.ErrorDataReceived, keep
+            program.BeginOutputReadLine()
+            program.BeginErrorReadLine()
+        End If
+    End Sub
+
+    ''' <summary>Starts the program and returns its TV window once its video window is showing.</summary>
+    Private Function StartProgram() As String
+        Launch()
         Assert.That(Ui.WaitFor(Function() Find("frmPlayer") IsNot Nothing, 30000), "the video window did not show")
         Ui.Pump(1000)
         Dim tv As String = Find("TeltaTec")
@@ -82,5 +100,42 @@ Public Class ExitTests
         Ui.Pump(700)
         XDo("key --window " & Find("frmPlayer") & " F6")
         AssertEnds()
+    End Sub
+
+    ''' <summary>
+    ''' With an update out, Yes on the alert downloads the setup file (the installer stand-in), and
+    ''' Install starts it and ends the program. Install is clicked until it is there to click.
+    ''' </summary>
+    <Test>
+    Public Sub InstallStartsTheDownloadedSetupAndEndsTheProgram()
+        Dim output As New Text.StringBuilder()
+        Dim layout As New frmStartup()
+        Ui.SetVersions("99.0.0.0", "1.0.0.0")
+        Try
+            Launch(output)
+            Assert.That(Ui.WaitFor(Function() Find("TeltaTec") IsNot Nothing, 30000), "the update alert did not show")
+            Ui.Pump(1500)
+            ClickAt(layout.UcUpdateAlert1.cmdYes)
+            Assert.That(Ui.WaitFor(Function()
+                                       ClickAt(layout.UcDownload1.cmdInstall)
+                                       Return program.WaitForExit(500)
+                                   End Function, 20000), "the program is still running")
+            Assert.That(Ui.WaitFor(Function() Find("Installer stand-in") IsNot Nothing), "the installer did not start")
+            SyncLock output
+                Assert.That(output.ToString(), Does.Not.Contain("Exception"))
+            End SyncLock
+        Finally
+            Ui.SetVersions("1.0.0.0", "1.0.0.0")
+            layout.Dispose()
+            Dim installer As String = Find("Installer stand-in")
+            If installer IsNot Nothing Then XDo("windowkill " & installer)
+        End Try
+    End Sub
+
+    ''' <summary>Clicks a button of frmStartup's panels, which sit at the corner of its window.</summary>
+    Private Shared Sub ClickAt(ByVal b As Control)
+        Dim window As String = Find("TeltaTec")
+        If window Is Nothing Then Return
+        XDo("mousemove --window " & window & " " & (b.Parent.Left + b.Left + b.Width \ 2) & " " & (b.Parent.Top + b.Top + b.Height \ 2) & " click 1")
     End Sub
 End Class
