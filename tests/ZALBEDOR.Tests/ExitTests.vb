@@ -104,7 +104,8 @@ Public Class ExitTests
 
     ''' <summary>
     ''' With an update out, Yes on the alert downloads the setup file (the installer stand-in), and
-    ''' Install starts it and ends the program. Install is clicked until it is there to click.
+    ''' Install starts it and ends the program. Both are clicked until they are there to click:
+    ''' where the other panel shows, neither spot holds a control that acts on a click.
     ''' </summary>
     <Test>
     Public Sub InstallStartsTheDownloadedSetupAndEndsTheProgram()
@@ -114,9 +115,8 @@ Public Class ExitTests
         Try
             Launch(output)
             Assert.That(Ui.WaitFor(Function() Find("TeltaTec") IsNot Nothing, 30000), "the update alert did not show")
-            Ui.Pump(1500)
-            ClickAt(layout.UcUpdateAlert1.cmdYes)
             Assert.That(Ui.WaitFor(Function()
+                                       ClickAt(layout.UcUpdateAlert1.cmdYes)
                                        ClickAt(layout.UcDownload1.cmdInstall)
                                        Return program.WaitForExit(500)
                                    End Function, 20000), "the program is still running")
