@@ -56,9 +56,8 @@ Public Class ucChannels
                 End If
             Next
             frmTVLive.UcFavorite1.ucLoad()
-            ' Starts the fifth channel button. With fewer than five rows this throws, and the
-            ' catch below shows the connection message.
-            cmd(4).doPlayButton()
+            ' Starts the fifth channel button; with fewer than five rows nothing starts.
+            If UBound(cmd) >= 4 Then cmd(4).doPlayButton()
             frmTVLive.UcPlayer1.process = ""
             frmTVLive.UcPlayer1.ad = False
             frmLoaded = True

@@ -33,6 +33,23 @@ Public Class ChannelTests
     End Sub
 
     <Test>
+    Public Sub FewerThanFiveChannelsLoadWithoutTheConnectionMessage()
+        Dim list As String = Path.Combine(Ui.StubData, "channels.xml")
+        Dim all As String = File.ReadAllText(list)
+        Dim three As XElement = XElement.Parse(all)
+        three.Elements("channel").Skip(3).Remove()
+        File.WriteAllText(list, three.ToString())
+        Try
+            Ui.TV.UcChannels1.ucLoad()
+            Assert.That(cmd.Length, [Is].EqualTo(3))
+            Assert.That(Ui.TV.UcPlayer1.process, [Is].Empty)
+        Finally
+            File.WriteAllText(list, all)
+            Ui.TV.UcChannels1.ucLoad()
+        End Try
+    End Sub
+
+    <Test>
     Public Sub PlaysAtTheSavedBandwidthAndKeepsTheChannelBefore()
         Ui.Play(2)
         File.WriteAllText("bandwidth.dat", "512k" & vbCrLf)
