@@ -21,7 +21,7 @@ Module modGeneral
         Dim path As String = f
         Dim user_name As String = user
         Dim DirInfo As DirectoryInfo = New DirectoryInfo(path)
-        Dim DirAcl As DirectorySecurity = New DirectorySecurity
+        Dim DirAcl As DirectorySecurity = DirInfo.GetAccessControl()
         DirAcl.AddAccessRule(New FileSystemAccessRule(user_name, FileSystemRights.Modify, _
                         InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, _
                         PropagationFlags.None, AccessControlType.Allow))
