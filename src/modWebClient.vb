@@ -37,19 +37,19 @@ Module modWebClient
             Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=lastversion&v=" + v)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
-            Dim wr As WebResponse = wrq.GetResponse
-            Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
-            Dim xtr As New XmlTextReader(sr)
-            xtr.XmlResolver = Nothing
-            Dim ds As New DataSet
-            ds.ReadXml(xtr)
-            wr.Close()
-            _sourceurl = ds.Tables(0).Rows(0).Item(1).ToString
-            If ds.Tables(0).Rows(0).Item(0).ToString = "The Application is up to date." Then
-                Return False
-            Else
-                Return True
-            End If
+            Using wr As WebResponse = wrq.GetResponse
+                Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
+                Dim xtr As New XmlTextReader(sr)
+                xtr.XmlResolver = Nothing
+                Dim ds As New DataSet
+                ds.ReadXml(xtr)
+                _sourceurl = ds.Tables(0).Rows(0).Item(1).ToString
+                If ds.Tables(0).Rows(0).Item(0).ToString = "The Application is up to date." Then
+                    Return False
+                Else
+                    Return True
+                End If
+            End Using
         Catch ex As Exception
             Return False
         End Try
@@ -60,18 +60,18 @@ Module modWebClient
             Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=forceupdate&v=" + v)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
-            Dim wr As WebResponse = wrq.GetResponse
-            Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
-            Dim xtr As New XmlTextReader(sr)
-            xtr.XmlResolver = Nothing
-            Dim ds As New DataSet
-            ds.ReadXml(xtr)
-            wr.Close()
-            If ds.Tables(0).Rows(0).Item(0).ToString = "1" Then
-                Return True
-            Else
-                Return False
-            End If
+            Using wr As WebResponse = wrq.GetResponse
+                Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
+                Dim xtr As New XmlTextReader(sr)
+                xtr.XmlResolver = Nothing
+                Dim ds As New DataSet
+                ds.ReadXml(xtr)
+                If ds.Tables(0).Rows(0).Item(0).ToString = "1" Then
+                    Return True
+                Else
+                    Return False
+                End If
+            End Using
         Catch ex As Exception
             Return False
         End Try
@@ -84,13 +84,13 @@ Module modWebClient
             Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=channellist")
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
-            Dim wr As WebResponse = wrq.GetResponse
-            Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
-            Dim xtr As New XmlTextReader(sr)
-            xtr.XmlResolver = Nothing
+            Using wr As WebResponse = wrq.GetResponse
+                Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
+                Dim xtr As New XmlTextReader(sr)
+                xtr.XmlResolver = Nothing
 
-            ds.ReadXml(xtr)
-            wr.Close()
+                ds.ReadXml(xtr)
+            End Using
             Return ds
         Catch ex As Exception
         End Try
@@ -102,12 +102,12 @@ Module modWebClient
             Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=bandwidthlist&ch=" + ch)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
-            Dim wr As WebResponse = wrq.GetResponse
-            Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
-            Dim xtr As New XmlTextReader(sr)
-            xtr.XmlResolver = Nothing
-            ds.ReadXml(xtr)
-            wr.Close()
+            Using wr As WebResponse = wrq.GetResponse
+                Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
+                Dim xtr As New XmlTextReader(sr)
+                xtr.XmlResolver = Nothing
+                ds.ReadXml(xtr)
+            End Using
             Return ds
         Catch ex As Exception
             'do nothing
@@ -121,12 +121,12 @@ Module modWebClient
             Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "GetData.aspx?d=tvplaylist&ch=" + ch + "&bid=" + bw)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
-            Dim wr As WebResponse = wrq.GetResponse
-            Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
-            Dim xtr As New XmlTextReader(sr)
-            xtr.XmlResolver = Nothing
-            ds.ReadXml(xtr)
-            wr.Close()
+            Using wr As WebResponse = wrq.GetResponse
+                Dim sr As New StreamReader(wr.GetResponseStream, Encoding.Default)
+                Dim xtr As New XmlTextReader(sr)
+                xtr.XmlResolver = Nothing
+                ds.ReadXml(xtr)
+            End Using
             Return ds.Tables(0).Rows(0).Item(0).ToString
 
         Catch ex As Exception
