@@ -53,9 +53,10 @@ Public Class ucDownload
             size2 = WebRequest.Create(link)
             webSizeDownload = size2.GetResponse()
             size1 = webSizeDownload.ContentLength
+            webSizeDownload.Close()
 
             size1 = CLng(size1 / 1024)
-            Label1.Text = size1 & "kb"
+            Label1.Invoke(Sub() Label1.Text = size1 & "kb")
 
             Dim myFile As New System.Net.WebClient()
             myFile.DownloadFile(link, Application.StartupPath & "\Download\setup.exe")
