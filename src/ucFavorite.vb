@@ -31,39 +31,39 @@ Public Class ucFavorite
         Dim i As System.Int32 = 0
         Try
 
-            Dim SR As New System.IO.StreamReader("fv.dat")
+            Using SR As New System.IO.StreamReader("fv.dat")
 
-            While Not SR.EndOfStream
-                Dim a As String = SR.ReadLine()
-                Dim b As New clsCheckbox
-                b.setControlInfo(5, top, Panel1)
+                While Not SR.EndOfStream
+                    Dim a As String = SR.ReadLine()
+                    Dim b As New clsCheckbox
+                    b.setControlInfo(5, top, Panel1)
 
 
-                ' The checkbox keeps the raw line, which cmdDel_Click matches against fv.dat
-                ' lines.
-                b.myLabel = a
-                If i = 0 Then
-                    ReDim chk(i)
-                    chk(i) = b
-                Else
-                    ReDim Preserve chk(i)
-                    chk(i) = b
+                    ' The checkbox keeps the raw line, which cmdDel_Click matches against fv.dat
+                    ' lines.
+                    b.myLabel = a
+                    If i = 0 Then
+                        ReDim chk(i)
+                        chk(i) = b
+                    Else
+                        ReDim Preserve chk(i)
+                        chk(i) = b
 
-                End If
-                i = i + 1
+                    End If
+                    i = i + 1
 
-                lb = New clsLabel
-                ' InStr is 1-based, so the id keeps its trailing space; "4 - News" gives id "4 ",
-                ' label "News", shown as "5 : News".
-                lb.myIDincontrolArray = a.Substring(0, InStr(a, " "))
-                a = a.Substring(InStr(a, " "))
-                lb.myLabel = a.Substring(2)
-                ' A line without a space or with a non-numeric id throws, ending the load at that
-                ' line.
-                lb.setControlInfo(20, top, 250, 25, CType(Trim(lb.myIDincontrolArray), Integer) + 1 & " : " & lb.myLabel, Panel1)
-                top = top + 30
-            End While
-            SR.Close()
+                    lb = New clsLabel
+                    ' InStr is 1-based, so the id keeps its trailing space; "4 - News" gives id "4 ",
+                    ' label "News", shown as "5 : News".
+                    lb.myIDincontrolArray = a.Substring(0, InStr(a, " "))
+                    a = a.Substring(InStr(a, " "))
+                    lb.myLabel = a.Substring(2)
+                    ' A line without a space or with a non-numeric id throws, ending the load at that
+                    ' line.
+                    lb.setControlInfo(20, top, 250, 25, CType(Trim(lb.myIDincontrolArray), Integer) + 1 & " : " & lb.myLabel, Panel1)
+                    top = top + 30
+                End While
+            End Using
         Catch ex As Exception
 
         End Try
@@ -107,14 +107,14 @@ Public Class ucFavorite
         End Try
         Try
 
-            Dim sw As New System.IO.StreamWriter("fv.dat")
-            For i = 0 To UBound(lines)
-                If lines(i) <> "delete" Then
-                    sw.WriteLine(lines(i))
-                End If
+            Using sw As New System.IO.StreamWriter("fv.dat")
+                For i = 0 To UBound(lines)
+                    If lines(i) <> "delete" Then
+                        sw.WriteLine(lines(i))
+                    End If
 
-            Next
-            sw.Close()
+                Next
+            End Using
         Catch ex As Exception
 
         End Try
