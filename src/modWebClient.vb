@@ -140,7 +140,9 @@ Module modWebClient
             Dim wb As New System.Net.WebClient
             Dim b() As Byte = wb.DownloadData(url)
             Dim s As New MemoryStream(b)
-            p.Image = New Bitmap(s)
+            Using logo As New Bitmap(s)
+                p.Image = New Bitmap(logo)
+            End Using
             s.Close()
         Catch ex As Exception
             Throw New ApplicationException("Image or logo not found!")
