@@ -229,6 +229,6 @@ Public Class ucPlayer
     ''' Help goes through the shared key handler, so clicking does the same as that key press.
     ''' </summary>
     Private Sub cmdhelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdhelp.Click
-        modKeyPress.myKeyPress(112)
+        modKeyPress.myKeyPress(Keys.F1)
     End Sub
 End Class
