@@ -17,12 +17,10 @@ Module modGeneral
     ''' <summary>
     ''' Grants the user Modify on the folder, inherited by its subfolders and files.
     ''' </summary>
-    Public Sub setPer(ByVal f As String, ByVal user As String)
-        Dim path As String = f
-        Dim user_name As String = user
-        Dim DirInfo As DirectoryInfo = New DirectoryInfo(path)
+    Public Sub setPer(ByVal folder As String, ByVal user As String)
+        Dim DirInfo As DirectoryInfo = New DirectoryInfo(folder)
         Dim DirAcl As DirectorySecurity = DirInfo.GetAccessControl()
-        DirAcl.AddAccessRule(New FileSystemAccessRule(user_name, FileSystemRights.Modify, _
+        DirAcl.AddAccessRule(New FileSystemAccessRule(user, FileSystemRights.Modify, _
                         InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, _
                         PropagationFlags.None, AccessControlType.Allow))
         DirInfo.SetAccessControl(DirAcl)
@@ -35,7 +33,7 @@ Module modGeneral
     ''' maps to "7", and any other version copies nothing.
     ''' </summary>
     Public Sub ChkVersion()
-        Dim arrStr() As String = Split(My.Computer.Info.OSFullName.ToString(), " ")
+        Dim arrStr() As String = Split(My.Computer.Info.OSFullName, " ")
         Dim ver As String = ""
         Dim i As Integer
 
