@@ -72,22 +72,22 @@ Public Class clsChannelsGenerate
 
 
     Private Sub cmd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd.Click
-        Dim s_Channel As String = ""
+        Dim s_bID As String = ""
         Dim s_bName As String
-        Dim ds As New DataSet
+        Dim ds As DataSet
 
 
         ds = getChannel(_myChannel)
         s_bName = ""
         Try
-            ' A missing or unreadable bandwidth.dat is swallowed below, leaving s_Channel empty so
+            ' A missing or unreadable bandwidth.dat is swallowed below, leaving s_bID empty so
             ' the fallback picks the stream.
             Dim streamReaderB As New System.IO.StreamReader("bandwidth.dat")
             s_bName = streamReaderB.ReadLine
             streamReaderB.Close()
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 If s_bName = ds.Tables(0).Rows(i)(1).ToString Then
-                    s_Channel = getbID(_myChannel, s_bName)
+                    s_bID = getbID(_myChannel, s_bName)
                     Exit For
                 End If
             Next
@@ -104,7 +104,7 @@ Public Class clsChannelsGenerate
 
             ' With no saved preference, or one this channel lacks, the last bandwidth row is used.
             ' A channel with no rows throws here and the outer Catch skips playback.
-            If s_Channel = "" Then
+            If s_bID = "" Then
                 s_bName = ds.Tables(0).Rows(ds.Tables(0).Rows.Count - 1)(1)
             End If
 
@@ -112,11 +112,11 @@ Public Class clsChannelsGenerate
             ' The label shows a 1-based number; an ID of "0" shows as "1 : name(bandwidth)".
             frmPlayer.Label1.Text = (CInt(_myIDincontrolArray) + 1).ToString & " : " & _myLabel & "(" & s_bName & ")"
             frmPlayer.Timer1.Start()
-            If Not s_Channel = "" Then
-                _player.URL = getPlayURL(_myChannel, s_Channel)
+            If Not s_bID = "" Then
+                _player.URL = getPlayURL(_myChannel, s_bID)
             Else
-                s_Channel = getbID(_myChannel, ds.Tables(0).Rows(ds.Tables(0).Rows.Count - 1)(1))
-                _player.URL = getPlayURL(_myChannel, s_Channel)
+                s_bID = getbID(_myChannel, ds.Tables(0).Rows(ds.Tables(0).Rows.Count - 1)(1))
+                _player.URL = getPlayURL(_myChannel, s_bID)
 
             End If
 
@@ -124,7 +124,7 @@ Public Class clsChannelsGenerate
             _returnChannel = _currentPlayChannel
             _currentPlayChannel = _myChannel
 
-            frmTVLive.UcChannels1.ucChannelucCombo = s_Channel
+            frmTVLive.UcChannels1.ucChannelucCombo = s_bID
             frmTVLive.UcRemote1.IDincontrolArray = (CInt(myIDincontrolArray) + 1).ToString
         Catch ex As Exception
 
