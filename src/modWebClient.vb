@@ -6,8 +6,7 @@ Module modWebClient
 
     Public Function getbID(ByVal Ch As String, ByVal bName As String) As String
         Try
-            Dim dsTemp As New DataSet
-            dsTemp = getChannel(Ch)
+            Dim dsTemp As DataSet = getChannel(Ch)
             Dim i As Integer
             For i = 0 To dsTemp.Tables(0).Rows.Count - 1
                 If bName = dsTemp.Tables(0).Rows(i).Item(1).ToString Then
@@ -33,7 +32,7 @@ Module modWebClient
 
     Public Function CheckUpdate(ByVal v As String) As Boolean
         Try
-            'heck for TV update
+            ' Check for TV update
             Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=lastversion&v=" + v)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
@@ -56,7 +55,7 @@ Module modWebClient
     End Function
     Public Function CheckMustUpdate(ByVal v As String) As Boolean
         Try
-            'heck for TV update
+            ' Check for TV update
             Dim wrq As WebRequest = WebRequest.Create(My.Settings.ServerUrl + "getdata.aspx?d=forceupdate&v=" + v)
             wrq.Headers.Add("userapi", "YOUR_API_USER")
             wrq.Headers.Add("apipas", "YOUR_API_PASSWORD")
