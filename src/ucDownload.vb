@@ -1,19 +1,18 @@
 Imports System.Net
 Public Class ucDownload
     Dim link As String
-    Dim size1 As Long
+    Dim totalSize As Long
     Dim isDownloaded As Boolean
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             If System.IO.File.Exists(Application.StartupPath & "\Download\setup.exe") Then
-                Dim size2 As Integer
+                Dim downloadedSize As Integer
                 Dim fileInfo1 As New System.IO.FileInfo(Application.StartupPath & "\Download\setup.exe")
-                size2 = CInt(fileInfo1.Length)
-                size2 = CInt(size2 / 1024)
-                Label2.Text = size2 & "kb"
+                downloadedSize = CInt(fileInfo1.Length)
+                downloadedSize = CInt(downloadedSize / 1024)
+                Label2.Text = downloadedSize & "kb"
 
-                Dim tmp As Double = (size2 * 100) / size1
-                ProgressBar1.Value = CInt(tmp)
+                ProgressBar1.Value = CInt((downloadedSize * 100) / totalSize)
             End If
         Catch ex As Exception
 
@@ -47,19 +46,19 @@ Public Class ucDownload
             System.IO.File.Delete(Application.StartupPath & "\Download\setup.exe")
             link = _sourceurl
 
-            Dim size2 As System.Net.WebRequest
-            Dim webSizeDownload As System.Net.WebResponse
+            Dim sizeRequest As System.Net.WebRequest
+            Dim sizeResponse As System.Net.WebResponse
 
-            size2 = WebRequest.Create(link)
-            webSizeDownload = size2.GetResponse()
-            size1 = webSizeDownload.ContentLength
-            webSizeDownload.Close()
+            sizeRequest = WebRequest.Create(link)
+            sizeResponse = sizeRequest.GetResponse()
+            totalSize = sizeResponse.ContentLength
+            sizeResponse.Close()
 
-            size1 = CLng(size1 / 1024)
-            Label1.Invoke(Sub() Label1.Text = size1 & "kb")
+            totalSize = CLng(totalSize / 1024)
+            Label1.Invoke(Sub() Label1.Text = totalSize & "kb")
 
-            Dim myFile As New System.Net.WebClient()
-            myFile.DownloadFile(link, Application.StartupPath & "\Download\setup.exe")
+            Dim client As New System.Net.WebClient()
+            client.DownloadFile(link, Application.StartupPath & "\Download\setup.exe")
             isDownloaded = True
         Catch ex As Exception
             MsgBox(ex.ToString)
