@@ -54,7 +54,7 @@ Public Class ucCombobox
         End Try
     End Sub
 
-    Private Sub cmdDown1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDown.Click
+    Private Sub cmdDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDown.Click
         Dim j, i As Integer
         Try
             ds = getChannel(_currentPlayChannel)
@@ -93,7 +93,7 @@ Public Class ucCombobox
 
     End Sub
 
-    Private Sub cmdUp1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUp.Click
+    Private Sub cmdUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUp.Click
         Dim j, i As Integer
         Try
             ds = getChannel(_currentPlayChannel)
@@ -140,9 +140,6 @@ Public Class ucCombobox
     Private Sub cmdUp1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdUp1.MouseLeave
     End Sub
 
-    Private Sub cmdUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUp.Click
-
-    End Sub
     Private _lowest As Boolean
     Private _highest As Boolean
     ''' <summary>
