@@ -23,26 +23,26 @@ Public Class ucChannels
     End Sub
     Sub ucLoad()
         Dim ds As DataSet
-        Dim ds1 As DataSet
+        Dim playList As DataSet
         Try
-            ds1 = getPlayList()
+            playList = getPlayList()
 
-            For x As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                ds = getChannel(ds1.Tables(0).Rows(x)(0))
-                Dim k As New clsChannelsGenerate
-                k.myLabel = getPlayList.Tables(0).Rows(x)(1).ToString
-                k.setControlInfo(posX, posY, 50, 43, "", getPlayList.Tables(0).Rows(x)(2).ToString, Panel1)
-                k.myChannel = getPlayList.Tables(0).Rows(x)(0).ToString
-                k.myIDincontrolArray = x
-                k.player = frmPlayer.AxWindowsMediaPlayer1
+            For x As Integer = 0 To playList.Tables(0).Rows.Count - 1
+                ds = getChannel(playList.Tables(0).Rows(x)(0))
+                Dim channelButton As New clsChannelsGenerate
+                channelButton.myLabel = getPlayList.Tables(0).Rows(x)(1).ToString
+                channelButton.setControlInfo(posX, posY, 50, 43, "", getPlayList.Tables(0).Rows(x)(2).ToString, Panel1)
+                channelButton.myChannel = getPlayList.Tables(0).Rows(x)(0).ToString
+                channelButton.myIDincontrolArray = x
+                channelButton.player = frmPlayer.AxWindowsMediaPlayer1
 
                 If x = 0 Then
                     ' A plain ReDim at x = 0 drops any buttons kept from an earlier load.
                     ReDim cmd(x)
-                    cmd(x) = k
+                    cmd(x) = channelButton
                 Else
                     ReDim Preserve cmd(x)
-                    cmd(x) = k
+                    cmd(x) = channelButton
                 End If
                 ' Two buttons per row. Button 0 goes at (13,10), button 1 at (67,10), and button 2
                 ' wraps to (13,60).
@@ -79,13 +79,6 @@ Public Class ucChannels
 
     End Property
     Private Sub cmdDefualt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDefualt.Click
-
-        Dim path As String
-        Try
-            path = Application.StartupPath
-        Catch ex As Exception
-
-        End Try
 
         Try
             ' "." is the designer default, meaning nothing was picked. Neither it nor "(Auto)" is
