@@ -28,26 +28,26 @@ Public Class ucFavorite
     ''' </summary>
     Public Sub ucLoad()
         Dim top As Integer = 10
-        Dim i As System.Int32 = 0
+        Dim i As Integer = 0
         Try
 
             Using SR As New System.IO.StreamReader("fv.dat")
 
                 While Not SR.EndOfStream
-                    Dim a As String = SR.ReadLine()
-                    Dim b As New clsCheckbox
-                    b.setControlInfo(5, top, Panel1)
+                    Dim line As String = SR.ReadLine()
+                    Dim box As New clsCheckbox
+                    box.setControlInfo(5, top, Panel1)
 
 
                     ' The checkbox keeps the raw line, which cmdDel_Click matches against fv.dat
                     ' lines.
-                    b.myLabel = a
+                    box.myLabel = line
                     If i = 0 Then
                         ReDim chk(i)
-                        chk(i) = b
+                        chk(i) = box
                     Else
                         ReDim Preserve chk(i)
-                        chk(i) = b
+                        chk(i) = box
 
                     End If
                     i = i + 1
@@ -55,9 +55,9 @@ Public Class ucFavorite
                     lb = New clsLabel
                     ' InStr is 1-based, so the id keeps its trailing space; "4 - News" gives id "4 ",
                     ' label "News", shown as "5 : News".
-                    lb.myIDincontrolArray = a.Substring(0, InStr(a, " "))
-                    a = a.Substring(InStr(a, " "))
-                    lb.myLabel = a.Substring(2)
+                    lb.myIDincontrolArray = line.Substring(0, InStr(line, " "))
+                    line = line.Substring(InStr(line, " "))
+                    lb.myLabel = line.Substring(2)
                     ' A line without a space or with a non-numeric id throws, ending the load at that
                     ' line.
                     lb.setControlInfo(20, top, 250, 25, CType(Trim(lb.myIDincontrolArray), Integer) + 1 & " : " & lb.myLabel, Panel1)
