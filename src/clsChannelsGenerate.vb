@@ -99,7 +99,7 @@ Public Class clsChannelsGenerate
 
         Try
 
-            _c = 0
+            _labelTicks = 0
 
 
             ' With no saved preference, or one this channel lacks, the last bandwidth row is used.
@@ -140,7 +140,7 @@ Public Class clsChannelsGenerate
     Public Sub doPlayCombo(ByVal bName As String)
         Dim s_bID As Integer
 
-        _c = 0
+        _labelTicks = 0
 
 
         frmPlayer.Label1.Text = (CInt(_myIDincontrolArray) + 1).ToString & " : " & _myLabel & "(" & bName & ")"

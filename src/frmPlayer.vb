@@ -1,11 +1,11 @@
 Public Class frmPlayer
 
     ''' <summary>
-    ''' Callers set Label1 and start the timer with _c at 0; the text clears after three ticks.
+    ''' Callers set Label1 and start the timer with _labelTicks at 0; the text clears after three ticks.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        _c = _c + 1
-        If _c >= 3 Then
+        _labelTicks = _labelTicks + 1
+        If _labelTicks >= 3 Then
             Label1.Text = ""
             Timer1.Stop()
         End If

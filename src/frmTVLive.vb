@@ -2,7 +2,7 @@ Imports ZALBEDOR.modGeneral
 Imports System.Security.AccessControl
 Public Class frmTVLive
 
-    Dim c As Integer = 0
+    Dim loadingTicks As Integer = 0
 
     Private Sub frmTVLive_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
@@ -140,7 +140,7 @@ Public Class frmTVLive
     ''' process is empty by that point.
     ''' </summary>
     Private Sub tmLoading_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmLoading.Tick
-        If c = 10 Then
+        If loadingTicks = 10 Then
             UcChannels1.ucLoad()
             UcRemote1.Visible = True
             UcChannels1.Visible = True
@@ -150,11 +150,11 @@ Public Class frmTVLive
                 frmPlayer.Show(Me)
             End If
         End If
-        c = c + 1
+        loadingTicks = loadingTicks + 1
     End Sub
     Private Sub UcPlayer1_vChange(ByVal v As Integer) Handles UcPlayer1.vChange
         frmPlayer.AxWindowsMediaPlayer1.settings.volume = v
-        _c = 0
+        _labelTicks = 0
         frmPlayer.Timer1.Start()
         frmPlayer.Label1.Text = "សំលេង: " & v & "%"
     End Sub

@@ -94,7 +94,7 @@ Module modKeyPress
             Case Keys.Space
                 _multiPush = Not _multiPush
                 _twoDigits = ""
-                _c = 0
+                _labelTicks = 0
                 If _multiPush Then
                     frmTVLive.UcRemote1.Label2.Text = "--"
                     frmPlayer.Label1.Text = "--"

@@ -14,5 +14,5 @@ Module modVariable
     Public _currentPlayChannel As String = ""
     Public _twoDigits As String = ""
     Public _CurrentPanel As String = "Remote"
-    Public _c As Integer = 0
+    Public _labelTicks As Integer = 0
 End Module

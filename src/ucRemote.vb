@@ -61,7 +61,7 @@ Public Class ucRemote
         End If
         _twoDigits = _twoDigits & n
         Label2.Text = _twoDigits
-        _c = 0
+        _labelTicks = 0
         frmPlayer.Label1.Text = _twoDigits
         frmPlayer.Timer1.Start()
         If Len(_twoDigits) = 2 Then
