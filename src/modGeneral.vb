@@ -3,15 +3,15 @@ Imports System.IO
 
 Module modGeneral
     ''' <summary>
-    ''' h is late-bound, so any object with settable Width and Height works.
+    ''' button is late-bound, so any object with settable Width and Height works.
     ''' </summary>
-    Public Sub effectOn33(ByVal h)
-        h.Width = 30
-        h.Height = 30
+    Public Sub effectOn33(ByVal button)
+        button.Width = 30
+        button.Height = 30
     End Sub
-    Public Sub effectOff33(ByVal h)
-        h.Width = 33
-        h.Height = 33
+    Public Sub effectOff33(ByVal button)
+        button.Width = 33
+        button.Height = 33
     End Sub
    
     ''' <summary>
