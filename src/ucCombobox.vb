@@ -20,10 +20,10 @@ Public Class ucCombobox
     End Sub
     Private j As Integer
     ''' <summary>
-    ''' Shows the row whose column 0 equals b, with index 0 the highest bandwidth and the last row
+    ''' Shows the row whose column 0 equals bID, with index 0 the highest bandwidth and the last row
     ''' the lowest; if nothing matches, the label stays unchanged and both arrows remain visible.
     ''' </summary>
-    Public Sub ucLoad(ByVal b As String)
+    Public Sub ucLoad(ByVal bID As String)
         Dim j As Integer
         Me.cmdDown2.Visible = False
         Me.cmdUp2.Visible = False
@@ -32,7 +32,7 @@ Public Class ucCombobox
         Try
             ds = getChannel(_currentPlayChannel)
             For j = 0 To ds.Tables(0).Rows.Count - 1
-                If b = ds.Tables(0).Rows(j).Item(0).ToString Then
+                If bID = ds.Tables(0).Rows(j).Item(0).ToString Then
                     Me.Label1.Text = ds.Tables(0).Rows(j).Item(1).ToString
                     ' With a single row, both end checks pass, so both arrows are swapped out.
                     If j = ds.Tables(0).Rows.Count - 1 Then
