@@ -7,8 +7,8 @@ Public Class ucDownload
         Try
             If System.IO.File.Exists(Application.StartupPath & "\Download\setup.exe") Then
                 Dim downloadedSize As Integer
-                Dim fileInfo1 As New System.IO.FileInfo(Application.StartupPath & "\Download\setup.exe")
-                downloadedSize = CInt(fileInfo1.Length)
+                Dim setupFile As New System.IO.FileInfo(Application.StartupPath & "\Download\setup.exe")
+                downloadedSize = CInt(setupFile.Length)
                 downloadedSize = CInt(downloadedSize / 1024)
                 Label2.Text = downloadedSize & "kb"
 
