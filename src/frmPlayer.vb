@@ -1,7 +1,8 @@
 Public Class frmPlayer
 
     ''' <summary>
-    ''' Callers set Label1 and start the timer with _labelTicks at 0; the text clears after three ticks.
+    ''' Callers set Label1 and start the timer with _labelTicks at 0; the text clears after three
+    ''' ticks.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         _labelTicks = _labelTicks + 1
