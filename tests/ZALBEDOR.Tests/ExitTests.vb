@@ -1,25 +1,28 @@
 ''' <summary>
 ''' Exit ends the process, so these run the program itself against the server stand-in and press
 ''' its keys and buttons with xdotool, once its video window shows (the channels are loaded).
-''' This process's own windows are hidden meanwhile, so that only the program's can be found, and
-''' keys are sent to the program's windows by name, never to whichever window has the focus.
+''' Only windows that were not there before the program started are found: this process's own stay
+''' listed under Mono after they are hidden. Keys are sent to the program's windows by name, never
+''' to whichever window has the focus.
 ''' </summary>
 Public Class ExitTests
 
     Private program As Process
     Private exitButton As Point
+    Private before As String() = {}
 
-    Private Shared Function XDo(ByVal args As String) As String
+    ''' <summary>Runs xdotool and returns the lines it prints (window IDs, for a search).</summary>
+    Private Shared Function XDo(ByVal args As String) As String()
         Dim psi As New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using p As Process = Process.Start(psi)
             Dim out As String = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
-            Return out.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).LastOrDefault()
+            Return out.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         End Using
     End Function
 
-    Private Shared Function Find(ByVal name As String) As String
-        Return XDo("search --onlyvisible --name ""^" & name & "$""")
+    Private Function Find(ByVal name As String) As String
+        Return XDo("search --onlyvisible --name ""^" & name & "$""").Except(before).LastOrDefault()
     End Function
 
     <SetUp>
@@ -45,6 +48,7 @@ Public Class ExitTests
         Dim exe As String = Path.Combine(Application.StartupPath, "ZALBEDOR.exe")
         Dim config As String = exe & ".config"
         File.WriteAllText(config, Text.RegularExpressions.Regex.Replace(File.ReadAllText(config), "<value>[^<]*</value>", "<value>" & Ui.Server & "</value>"))
+        before = XDo("search --name """"")
         Dim psi As New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         psi.RedirectStandardOutput = output IsNot Nothing
@@ -133,7 +137,7 @@ Public Class ExitTests
     End Sub
 
     ''' <summary>Clicks a button of frmStartup's panels, which sit at the corner of its window.</summary>
-    Private Shared Sub ClickAt(ByVal b As Control)
+    Private Sub ClickAt(ByVal b As Control)
         Dim window As String = Find("TeltaTec")
         If window Is Nothing Then Return
         XDo("mousemove --window " & window & " " & (b.Parent.Left + b.Left + b.Width \ 2) & " " & (b.Parent.Top + b.Top + b.Height \ 2) & " click 1")
